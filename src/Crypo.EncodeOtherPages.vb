@@ -6,7 +6,7 @@ Partial Public Class Crypo
     ''' Opens the browser form on one fixed page. Every handler below follows these same steps and
     ''' differs only in the address written to TextBox1.
     ''' </summary>
-    Private Sub Button70_Click_(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button70.Click
+    Private Sub Button70_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button70.Click
         Descyp_Bowser.Show()
         ' Both boxes are emptied first because the address is added with +=. Without this, a
         ' second click would tack the new address onto the old one.

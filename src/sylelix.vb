@@ -44,7 +44,7 @@ Partial Class sylelix
     ''' <summary>
     ''' A left-button press on the title bar keeps the cursor's offset inside the form for the drag.
     ''' </summary>
-    Private Sub Picturebox3_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox3.MouseDown
+    Private Sub PictureBox3_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox3.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Left Then
             x = Windows.Forms.Control.MousePosition.X - Me.Location.X
             y = Windows.Forms.Control.MousePosition.Y - Me.Location.Y
@@ -56,7 +56,7 @@ Partial Class sylelix
     ''' offset inside the form when the drag starts. For example, cursor at (500, 300) with x = 20
     ''' and y = 10 puts the form at (480, 290).
     ''' </summary>
-    Private Sub Picturebox3_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox3.MouseMove
+    Private Sub PictureBox3_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox3.MouseMove
         ' Only a left-button drag moves the form. Other buttons leave it in place.
         If e.Button = Windows.Forms.MouseButtons.Left Then
             newpoint = Windows.Forms.Control.MousePosition
@@ -99,7 +99,7 @@ Partial Class sylelix
         End
     End Sub
 
-    Private Sub PictureBox9_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox9.MouseEnter
+    Private Sub PictureBox9_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox9.MouseEnter
         ' The height acts as the state flag. The picture grows to 55 by 24 only from 22, so any
         ' other height makes this do nothing.
         If PictureBox9.Height = 22 Then
@@ -111,9 +111,10 @@ Partial Class sylelix
     End Sub
 
     ''' <summary>
-    ''' This undoes Click_1 only when the height is 24, giving back 50 by 22. Stretch mode stays on.
+    ''' This undoes the MouseEnter handler only when the height is 24, giving back 50 by 22. Stretch
+    ''' mode stays on.
     ''' </summary>
-    Private Sub PictureBox9_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox9.MouseLeave
+    Private Sub PictureBox9_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox9.MouseLeave
         If PictureBox9.Height = 24 Then
             PictureBox9.Width = 55
             PictureBox9.Height = 22
@@ -121,7 +122,7 @@ Partial Class sylelix
         End If
     End Sub
 
-    Private Sub PictureBox10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox10.MouseEnter
+    Private Sub PictureBox10_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox10.MouseEnter
         If PictureBox10.Height = 22 Then
             PictureBox10.Width = 50
             PictureBox10.SizeMode = PictureBoxSizeMode.StretchImage
@@ -130,7 +131,7 @@ Partial Class sylelix
         End If
     End Sub
 
-    Private Sub PictureBox10_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox10.MouseLeave
+    Private Sub PictureBox10_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox10.MouseLeave
         If PictureBox10.Height = 24 Then
             PictureBox10.Width = 55
             PictureBox10.Height = 22
@@ -138,7 +139,7 @@ Partial Class sylelix
         End If
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub sylelix_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Background play returns at once, so loading the form does not wait for the sound.
         My.Computer.Audio.Play(My.Resources.sondDecrypt, AudioPlayMode.Background)
         'bruitage de la fenetre
