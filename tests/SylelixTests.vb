@@ -1,5 +1,5 @@
 ''' <summary>
-''' The main window's jobs, through its handlers as their Handles clauses join them.
+''' What the main window does, through its handlers as their Handles clauses join them.
 ''' </summary>
 <Collection("Forms")>
 Public Class SylelixTests
